@@ -14,7 +14,7 @@ Public Enum enmSecurityAccessMod As Integer
     DelUser = 10000
     CreateUser = 100000
     OnlinePlay = 10000000
-    Setting = 10000000
+    Setting = 100000000
     Search = 1000000
     ''' <summary>
     ''' The largest power of ten an Integer can hold.
